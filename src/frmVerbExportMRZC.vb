@@ -138,7 +138,7 @@ Public Class frmVerbExportMRZC
             ' The length is checked before spaces are stripped, so a 32-character name with three
             ' spaces is still re-prompted. The suggested default already has its spaces removed.
             Do While DBName.Length > 30
-                DBName = InputBox(frmVocabTrainer.GeneralStrings.GetString("mrzcShorterName"), frmVocabTrainer.GeneralStrings.GetString("MmrzcDBName"), DBName.Replace(" ", ""))
+                DBName = InputBox(frmVocabTrainer.GeneralStrings.GetString("mrzcShorterName"), frmVocabTrainer.GeneralStrings.GetString("mrzcDBName"), DBName.Replace(" ", ""))
             Loop
             DBName = DBName.Replace(" ", "")
             ' If InputBox is cancelled it returns an empty string, so cancelling any prompt ends

@@ -1,0 +1,37 @@
+-- Schema of the grammar database: one table of verbs for each language and verb type.
+CREATE TABLE SpanishSimpleAR (ID INTEGER PRIMARY KEY AUTOINCREMENT, Infinitive TEXT, English TEXT,
+  PresentIndicativeYO TEXT, PresentIndicativeTU TEXT, PresentIndicativeUD TEXT, PresentIndicativeNOSOTROS TEXT, PresentIndicativeVOSOTROS TEXT, PresentIndicativeUDS TEXT,
+  ImperfectIndicativeYO TEXT, ImperfectIndicativeTU TEXT, ImperfectIndicativeUD TEXT, ImperfectIndicativeNOSOTROS TEXT, ImperfectIndicativeVOSOTROS TEXT, ImperfectIndicativeUDS TEXT,
+  FutureYO TEXT, FutureTU TEXT, FutureUD TEXT, FutureNOSOTROS TEXT, FutureVOSOTROS TEXT, FutureUDS TEXT);
+CREATE TABLE SpanishSimpleER (ID INTEGER PRIMARY KEY AUTOINCREMENT, Infinitive TEXT, English TEXT,
+  PresentIndicativeYO TEXT, PresentIndicativeTU TEXT, PresentIndicativeUD TEXT, PresentIndicativeNOSOTROS TEXT, PresentIndicativeVOSOTROS TEXT, PresentIndicativeUDS TEXT,
+  ImperfectIndicativeYO TEXT, ImperfectIndicativeTU TEXT, ImperfectIndicativeUD TEXT, ImperfectIndicativeNOSOTROS TEXT, ImperfectIndicativeVOSOTROS TEXT, ImperfectIndicativeUDS TEXT,
+  FutureYO TEXT, FutureTU TEXT, FutureUD TEXT, FutureNOSOTROS TEXT, FutureVOSOTROS TEXT, FutureUDS TEXT);
+CREATE TABLE SpanishSimpleIR (ID INTEGER PRIMARY KEY AUTOINCREMENT, Infinitive TEXT, English TEXT,
+  PresentIndicativeYO TEXT, PresentIndicativeTU TEXT, PresentIndicativeUD TEXT, PresentIndicativeNOSOTROS TEXT, PresentIndicativeVOSOTROS TEXT, PresentIndicativeUDS TEXT,
+  ImperfectIndicativeYO TEXT, ImperfectIndicativeTU TEXT, ImperfectIndicativeUD TEXT, ImperfectIndicativeNOSOTROS TEXT, ImperfectIndicativeVOSOTROS TEXT, ImperfectIndicativeUDS TEXT,
+  FutureYO TEXT, FutureTU TEXT, FutureUD TEXT, FutureNOSOTROS TEXT, FutureVOSOTROS TEXT, FutureUDS TEXT);
+CREATE TABLE FrenchSimpleER (ID INTEGER PRIMARY KEY AUTOINCREMENT, Infinitive TEXT, English TEXT,
+  PresentIndicativeYO TEXT, PresentIndicativeTU TEXT, PresentIndicativeUD TEXT, PresentIndicativeNOSOTROS TEXT, PresentIndicativeVOSOTROS TEXT, PresentIndicativeUDS TEXT,
+  ImperfectIndicativeYO TEXT, ImperfectIndicativeTU TEXT, ImperfectIndicativeUD TEXT, ImperfectIndicativeNOSOTROS TEXT, ImperfectIndicativeVOSOTROS TEXT, ImperfectIndicativeUDS TEXT,
+  FutureYO TEXT, FutureTU TEXT, FutureUD TEXT, FutureNOSOTROS TEXT, FutureVOSOTROS TEXT, FutureUDS TEXT);
+CREATE TABLE FrenchSimpleIR (ID INTEGER PRIMARY KEY AUTOINCREMENT, Infinitive TEXT, English TEXT,
+  PresentIndicativeYO TEXT, PresentIndicativeTU TEXT, PresentIndicativeUD TEXT, PresentIndicativeNOSOTROS TEXT, PresentIndicativeVOSOTROS TEXT, PresentIndicativeUDS TEXT,
+  ImperfectIndicativeYO TEXT, ImperfectIndicativeTU TEXT, ImperfectIndicativeUD TEXT, ImperfectIndicativeNOSOTROS TEXT, ImperfectIndicativeVOSOTROS TEXT, ImperfectIndicativeUDS TEXT,
+  FutureYO TEXT, FutureTU TEXT, FutureUD TEXT, FutureNOSOTROS TEXT, FutureVOSOTROS TEXT, FutureUDS TEXT);
+CREATE TABLE FrenchSimpleRE (ID INTEGER PRIMARY KEY AUTOINCREMENT, Infinitive TEXT, English TEXT,
+  PresentIndicativeYO TEXT, PresentIndicativeTU TEXT, PresentIndicativeUD TEXT, PresentIndicativeNOSOTROS TEXT, PresentIndicativeVOSOTROS TEXT, PresentIndicativeUDS TEXT,
+  ImperfectIndicativeYO TEXT, ImperfectIndicativeTU TEXT, ImperfectIndicativeUD TEXT, ImperfectIndicativeNOSOTROS TEXT, ImperfectIndicativeVOSOTROS TEXT, ImperfectIndicativeUDS TEXT,
+  FutureYO TEXT, FutureTU TEXT, FutureUD TEXT, FutureNOSOTROS TEXT, FutureVOSOTROS TEXT, FutureUDS TEXT);
+CREATE TABLE ItalianSimpleARE (ID INTEGER PRIMARY KEY AUTOINCREMENT, Infinitive TEXT, English TEXT,
+  PresentIndicativeYO TEXT, PresentIndicativeTU TEXT, PresentIndicativeUD TEXT, PresentIndicativeNOSOTROS TEXT, PresentIndicativeVOSOTROS TEXT, PresentIndicativeUDS TEXT,
+  ImperfectIndicativeYO TEXT, ImperfectIndicativeTU TEXT, ImperfectIndicativeUD TEXT, ImperfectIndicativeNOSOTROS TEXT, ImperfectIndicativeVOSOTROS TEXT, ImperfectIndicativeUDS TEXT,
+  FutureYO TEXT, FutureTU TEXT, FutureUD TEXT, FutureNOSOTROS TEXT, FutureVOSOTROS TEXT, FutureUDS TEXT);
+CREATE TABLE ItalianSimpleERE (ID INTEGER PRIMARY KEY AUTOINCREMENT, Infinitive TEXT, English TEXT,
+  PresentIndicativeYO TEXT, PresentIndicativeTU TEXT, PresentIndicativeUD TEXT, PresentIndicativeNOSOTROS TEXT, PresentIndicativeVOSOTROS TEXT, PresentIndicativeUDS TEXT,
+  ImperfectIndicativeYO TEXT, ImperfectIndicativeTU TEXT, ImperfectIndicativeUD TEXT, ImperfectIndicativeNOSOTROS TEXT, ImperfectIndicativeVOSOTROS TEXT, ImperfectIndicativeUDS TEXT,
+  FutureYO TEXT, FutureTU TEXT, FutureUD TEXT, FutureNOSOTROS TEXT, FutureVOSOTROS TEXT, FutureUDS TEXT);
+CREATE TABLE ItalianSimpleIRE (ID INTEGER PRIMARY KEY AUTOINCREMENT, Infinitive TEXT, English TEXT,
+  PresentIndicativeYO TEXT, PresentIndicativeTU TEXT, PresentIndicativeUD TEXT, PresentIndicativeNOSOTROS TEXT, PresentIndicativeVOSOTROS TEXT, PresentIndicativeUDS TEXT,
+  ImperfectIndicativeYO TEXT, ImperfectIndicativeTU TEXT, ImperfectIndicativeUD TEXT, ImperfectIndicativeNOSOTROS TEXT, ImperfectIndicativeVOSOTROS TEXT, ImperfectIndicativeUDS TEXT,
+  FutureYO TEXT, FutureTU TEXT, FutureUD TEXT, FutureNOSOTROS TEXT, FutureVOSOTROS TEXT, FutureUDS TEXT);
