@@ -196,7 +196,7 @@ Partial Public Class frmSpanishRegularVerbsCompound
             lstVerbs.Items.Add(rs.Fields("Infinitive").Value.ToString)
             rs.MoveNext()
         End While
-        lstVerbs.SelectedIndex = lstVerbs.Items.IndexOf(Selected)
+        If Selected <> "" Then lstVerbs.SelectedIndex = lstVerbs.Items.IndexOf(Selected)
     End Sub
 
     Private Sub lstVerbs_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstVerbs.SelectedIndexChanged
@@ -265,10 +265,12 @@ Partial Public Class frmSpanishRegularVerbsCompound
     End Sub
 
     ''' <summary>
-    ''' Selecting the text on entry lets a retry overwrite the last answer.
+    ''' Selecting the text on entry lets a retry overwrite the last answer. The selection is posted,
+    ''' so that a mouse click that entered the box has placed its caret first.
     ''' </summary>
     Private Sub AnswerBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        CType(sender, TextBox).SelectAll()
+        Dim Box As TextBox = CType(sender, TextBox)
+        Box.BeginInvoke(New MethodInvoker(AddressOf Box.SelectAll))
     End Sub
 
     Private Sub btnShowAnswers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowAnswers.Click

@@ -54,8 +54,10 @@ Public Module TestHelpers
                 End Try
             End Sub)
         t.SetApartmentState(Threading.ApartmentState.STA)
+        ' A dialog left unanswered would wait for ever: the test fails instead.
+        t.IsBackground = True
         t.Start()
-        t.Join()
+        Assert.True(t.Join(60000), "a window waited for an answer")
         If failure IsNot Nothing Then Throw New Exception(failure.ToString)
     End Sub
 
@@ -109,7 +111,7 @@ Public Module TestHelpers
     ''' </summary>
     Public Function Type(ByVal text As String) As Action(Of Form)
         Return Sub(dlg)
-                   AllControls(dlg).First(Function(c) TypeOf c Is TextBox Or TypeOf c Is ComboBox).Text = text
+                   AllControls(dlg).Where(Function(c) TypeOf c Is TextBox Or TypeOf c Is ComboBox).OrderBy(Function(c) c.TabIndex).First.Text = text
                    CType(dlg.AcceptButton, Button).PerformClick()
                End Sub
     End Function
