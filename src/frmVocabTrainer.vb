@@ -158,6 +158,7 @@ Partial Public Class frmVocabTrainer
     Private Sub frmVocabTrainer_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         VocabDatabase.Close()
         GrammarDatabase.Close()
+        settings.Dispose()
     End Sub
 
     ''' <summary>
@@ -288,6 +289,7 @@ Partial Public Class frmVocabTrainer
         Dim getIDcmd As New OleDb.OleDbCommand("SELECT MAX(ID) FROM Stacks", VocabDatabase)
         Dim frm As New frmEditStack(CLng(getIDcmd.ExecuteScalar()))
         frm.ShowDialog(Me)
+        frm.Dispose()
     End Sub
 
     Private Sub EditSelectedStackToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditSelectedStackToolStripMenuItem.Click
@@ -297,6 +299,7 @@ Partial Public Class frmVocabTrainer
         End If
         Dim frm As New frmEditStack(CLng(dgvStacks.SelectedRows(0).Cells("ID").Value))
         frm.ShowDialog(Me)
+        frm.Dispose()
     End Sub
 
     Private Sub DeleteSelectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSelectToolStripMenuItem.Click
@@ -392,6 +395,7 @@ Partial Public Class frmVocabTrainer
     Private Sub ExportVerbsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportVerbsToolStripMenuItem.Click
         Dim frm As New frmVerbExportMRZC
         frm.ShowDialog(Me)
+        frm.Dispose()
     End Sub
 
     Private Sub PlayWordFallToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayWordFallToolStripMenuItem.Click

@@ -63,6 +63,7 @@ Public Class StackJobsTests
     Public Sub ExportedDataImportsAsTheSameStacks()
         MakeDatabases(ThreeStacks)
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath, "export.txt")
+        IO.File.Delete(file)
         Const Everything As String = "SELECT Name, StackLanguage, Comments, English, Target, Learned, Mastered FROM Stacks JOIN Words ON StackID = Stacks.ID ORDER BY Words.ID"
         Dim before As String = Query(Everything)
         WithMainWindow(
