@@ -126,89 +126,98 @@ Public Class frmVerbExportMRZC
             MySWriter.Close()
             MsgBox(frmVocabTrainer.GeneralStrings.GetString("ExportComplete"), MsgBoxStyle.Information + MsgBoxStyle.OkOnly, frmVocabTrainer.GeneralStrings.GetString("Succeeded"))
         ElseIf rdMRZC.Checked Then
-            Dim dlgSave As New SaveFileDialog
-            dlgSave.Filter = frmVocabTrainer.GeneralStrings.GetString("PalmDatabaseFiles") & " (*.pdb)|*.pdb|All Files (*.*)|*.*"
-            dlgSave.FileName = "verbs.pdb"
-            If (dlgSave.ShowDialog() = DialogResult.Cancel) Then Exit Sub
-            If (dlgSave.FileName = "") Then Exit Sub
-
-            Dim DBName As String
-            DBName = InputBox(frmVocabTrainer.GeneralStrings.GetString("mrzcEnterDBName"), frmVocabTrainer.GeneralStrings.GetString("mrzcDBName"), "Verbs")
-
-            ' The length is checked before spaces are stripped, so a 32-character name with three
-            ' spaces is still re-prompted. The suggested default already has its spaces removed.
-            Do While DBName.Length > 30
-                DBName = InputBox(frmVocabTrainer.GeneralStrings.GetString("mrzcShorterName"), frmVocabTrainer.GeneralStrings.GetString("mrzcDBName"), DBName.Replace(" ", ""))
-            Loop
-            DBName = DBName.Replace(" ", "")
-            ' If InputBox is cancelled it returns an empty string, so cancelling any prompt ends
-            ' here without writing a file.
-            If DBName = "" Then Exit Sub
-
-            Dim MySWriter As IO.TextWriter
-            Try
-                ' The intermediate file sits beside the chosen .pdb with the same base name, so
-                ' C:\x\verbs.pdb gives C:\x\verbs.mrc.
-                MySWriter = New IO.StreamWriter(IO.Path.ChangeExtension(dlgSave.FileName, ".mrc"))
-            Catch ex As Exception
-                MsgBox(frmVocabTrainer.GeneralStrings.GetString("CouldNotWriteFile"), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, frmVocabTrainer.GeneralStrings.GetString("ErrorOccurred"))
-                Exit Sub
-            End Try
-
-            ' The file opens with a header of "#", the database name, the category and a blank
-            ' line. The six lines per record below are written verbatim in a fixed order.
-            MySWriter.WriteLine("#")
-            MySWriter.WriteLine(DBName)
-            MySWriter.WriteLine(ComboBox1.Items.Item(ComboBox1.SelectedIndex).ToString & " Verbs")
-            MySWriter.WriteLine("")
-
-            Dim it As SimpleWord
-            For Each it In ExportData
-                MySWriter.WriteLine(it.English)
-                MySWriter.WriteLine(ComboBox1.Items.Item(ComboBox1.SelectedIndex).ToString & " Verbs")
-                MySWriter.WriteLine("1#0#1")
-                MySWriter.WriteLine(it.Foreign)
-                MySWriter.WriteLine("#")
-                MySWriter.WriteLine("")
-            Next
-
-            ' The writer must be closed here, before the converter starts, so that the whole .mrc
-            ' is flushed to disk when mrzc.exe reads it.
-            MySWriter.Close()
-
-            Dim mrzcLocation As String = IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
-            ' A backslash is added only if the directory does not already end in one, so C:\App
-            ' becomes C:\App\mrzc.exe.
-            mrzcLocation = mrzcLocation + IIf(mrzcLocation.EndsWith("\"), "", "\") + "mrzc.exe"
-            If Not (IO.File.Exists(mrzcLocation)) Then
-                Dim mrzcFileDialog As New OpenFileDialog
-                mrzcFileDialog.Title = "Please locate MRZC.exe"
-                mrzcFileDialog.Filter = "mrzc.exe|mrzc.exe"
-                ' If this dialog is cancelled, FileName stays empty, File.Exists is False and the
-                ' converter is skipped.
-                mrzcFileDialog.ShowDialog()
-                mrzcLocation = mrzcFileDialog.FileName
-            End If
-            If (IO.File.Exists(mrzcLocation)) Then
-                ' Both paths go through the owner's GetShortPathName and are passed unquoted,
-                ' output .pdb first and .mrc input second. WaitForExit keeps the UI blocked until
-                ' the converter finishes, which is required because the .mrc is deleted right
-                ' after.
-                Process.Start(mrzcLocation, "-c " & CType(Owner, frmVocabTrainer).GetShortPathName(dlgSave.FileName) & " " & CType(Owner, frmVocabTrainer).GetShortPathName(IO.Path.ChangeExtension(dlgSave.FileName, ".mrc"))).WaitForExit()
-                Try
-                    ' A failed delete is ignored, which leaves the .mrc beside the .pdb.
-                    IO.File.Delete(IO.Path.ChangeExtension(dlgSave.FileName, ".mrc"))
-                Catch
-                End Try
-            End If
-            ' Success is judged only by whether the .pdb exists after the converter step.
-            If (IO.File.Exists(dlgSave.FileName)) Then
-                MsgBox(frmVocabTrainer.GeneralStrings.GetString("VerbsExported") & vbCrLf & vbCrLf & frmVocabTrainer.GeneralStrings.GetString("mrzcMoreInfo"), MsgBoxStyle.Information + MsgBoxStyle.OkOnly, frmVocabTrainer.GeneralStrings.GetString("Succeeded"))
-            Else
-                MsgBox(frmVocabTrainer.GeneralStrings.GetString("mrzcProblem"), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, frmVocabTrainer.GeneralStrings.GetString("ErrorOccurred"))
-            End If
+            ExportToMemorizer(ExportData, ComboBox1.Items.Item(ComboBox1.SelectedIndex).ToString & " Verbs", "Verbs", CType(Owner, frmVocabTrainer))
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Writes the cards (items with English and Foreign) as a Memorizer .mrc file beside the .pdb
+    ''' that the user chooses, and converts it with mrzc.exe. The main window's export of the selected
+    ''' stacks shares it.
+    ''' </summary>
+    Friend Shared Sub ExportToMemorizer(ByVal ExportData As System.Collections.ArrayList, ByVal Category As String, ByVal DefaultName As String, ByVal Owner As frmVocabTrainer)
+        Dim dlgSave As New SaveFileDialog
+        dlgSave.Filter = frmVocabTrainer.GeneralStrings.GetString("PalmDatabaseFiles") & " (*.pdb)|*.pdb|All Files (*.*)|*.*"
+        dlgSave.FileName = DefaultName.ToLower & ".pdb"
+        If (dlgSave.ShowDialog() = DialogResult.Cancel) Then Exit Sub
+        If (dlgSave.FileName = "") Then Exit Sub
+
+        Dim DBName As String
+        DBName = InputBox(frmVocabTrainer.GeneralStrings.GetString("mrzcEnterDBName"), frmVocabTrainer.GeneralStrings.GetString("mrzcDBName"), DefaultName)
+
+        ' The length is checked before spaces are stripped, so a 32-character name with three
+        ' spaces is still re-prompted. The suggested default already has its spaces removed.
+        Do While DBName.Length > 30
+            DBName = InputBox(frmVocabTrainer.GeneralStrings.GetString("mrzcShorterName"), frmVocabTrainer.GeneralStrings.GetString("mrzcDBName"), DBName.Replace(" ", ""))
+        Loop
+        DBName = DBName.Replace(" ", "")
+        ' If InputBox is cancelled it returns an empty string, so cancelling any prompt ends
+        ' here without writing a file.
+        If DBName = "" Then Exit Sub
+
+        Dim MySWriter As IO.TextWriter
+        Try
+            ' The intermediate file sits beside the chosen .pdb with the same base name, so
+            ' C:\x\verbs.pdb gives C:\x\verbs.mrc.
+            MySWriter = New IO.StreamWriter(IO.Path.ChangeExtension(dlgSave.FileName, ".mrc"))
+        Catch ex As Exception
+            MsgBox(frmVocabTrainer.GeneralStrings.GetString("CouldNotWriteFile"), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, frmVocabTrainer.GeneralStrings.GetString("ErrorOccurred"))
+            Exit Sub
+        End Try
+
+        ' The file opens with a header of "#", the database name, the category and a blank
+        ' line. The six lines per record below are written verbatim in a fixed order.
+        MySWriter.WriteLine("#")
+        MySWriter.WriteLine(DBName)
+        MySWriter.WriteLine(Category)
+        MySWriter.WriteLine("")
+
+        Dim it As Object
+        For Each it In ExportData
+            MySWriter.WriteLine(it.English)
+            MySWriter.WriteLine(Category)
+            MySWriter.WriteLine("1#0#1")
+            MySWriter.WriteLine(it.Foreign)
+            MySWriter.WriteLine("#")
+            MySWriter.WriteLine("")
+        Next
+
+        ' The writer must be closed here, before the converter starts, so that the whole .mrc
+        ' is flushed to disk when mrzc.exe reads it.
+        MySWriter.Close()
+
+        Dim mrzcLocation As String = IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
+        ' A backslash is added only if the directory does not already end in one, so C:\App
+        ' becomes C:\App\mrzc.exe.
+        mrzcLocation = mrzcLocation + IIf(mrzcLocation.EndsWith("\"), "", "\") + "mrzc.exe"
+        If Not (IO.File.Exists(mrzcLocation)) Then
+            Dim mrzcFileDialog As New OpenFileDialog
+            mrzcFileDialog.Title = "Please locate MRZC.exe"
+            mrzcFileDialog.Filter = "mrzc.exe|mrzc.exe"
+            ' If this dialog is cancelled, FileName stays empty, File.Exists is False and the
+            ' converter is skipped.
+            mrzcFileDialog.ShowDialog()
+            mrzcLocation = mrzcFileDialog.FileName
+        End If
+        If (IO.File.Exists(mrzcLocation)) Then
+            ' Both paths go through the owner's GetShortPathName and are passed unquoted,
+            ' output .pdb first and .mrc input second. WaitForExit keeps the UI blocked until
+            ' the converter finishes, which is required because the .mrc is deleted right
+            ' after.
+            Process.Start(mrzcLocation, "-c " & CType(Owner, frmVocabTrainer).GetShortPathName(dlgSave.FileName) & " " & CType(Owner, frmVocabTrainer).GetShortPathName(IO.Path.ChangeExtension(dlgSave.FileName, ".mrc"))).WaitForExit()
+            Try
+                ' A failed delete is ignored, which leaves the .mrc beside the .pdb.
+                IO.File.Delete(IO.Path.ChangeExtension(dlgSave.FileName, ".mrc"))
+            Catch
+            End Try
+        End If
+        ' Success is judged only by whether the .pdb exists after the converter step.
+        If (IO.File.Exists(dlgSave.FileName)) Then
+            MsgBox(frmVocabTrainer.GeneralStrings.GetString("VerbsExported") & vbCrLf & vbCrLf & frmVocabTrainer.GeneralStrings.GetString("mrzcMoreInfo"), MsgBoxStyle.Information + MsgBoxStyle.OkOnly, frmVocabTrainer.GeneralStrings.GetString("Succeeded"))
+        Else
+            MsgBox(frmVocabTrainer.GeneralStrings.GetString("mrzcProblem"), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, frmVocabTrainer.GeneralStrings.GetString("ErrorOccurred"))
+        End If
     End Sub
 
     ''' <summary>

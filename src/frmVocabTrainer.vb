@@ -392,6 +392,17 @@ Partial Public Class frmVocabTrainer
         MsgBox(GeneralStrings.GetString("ExportComplete"), MsgBoxStyle.Information, GeneralStrings.GetString("Succeeded"))
     End Sub
 
+    ''' <summary>
+    ''' Writes the words of the selected stacks as a Memorizer database, the way Export Verbs does.
+    ''' </summary>
+    Private Sub ExportSelecedStacksToMemorizerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportSelecedStacksToMemorizerToolStripMenuItem.Click
+        If dgvStacks.SelectedRows.Count = 0 Then
+            MsgBox(GeneralStrings.GetString("SelectStackFirstLONG"), MsgBoxStyle.Information, GeneralStrings.GetString("SelectStackFirst"))
+            Exit Sub
+        End If
+        frmVerbExportMRZC.ExportToMemorizer(DumpSelectedStacksToWordArrayList(False, True, True), cmbLang.Text, cmbLang.Text, Me)
+    End Sub
+
     Private Sub ExportVerbsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportVerbsToolStripMenuItem.Click
         Dim frm As New frmVerbExportMRZC
         frm.ShowDialog(Me)

@@ -79,4 +79,19 @@ Public Class StackJobsTests
             End Sub)
         Assert.Equal(before, Query(Everything))
     End Sub
+    <Fact>
+    Public Sub MemorizerExportHasARecordPerWordOfTheSelectedStack()
+        MakeDatabases(ThreeStacks)
+        Dim pdb As String = IO.Path.Combine(IO.Path.GetTempPath, "stacks.pdb")
+        IO.File.Delete(pdb)
+        WithMainWindow(
+            Sub(main)
+                SelectStack(main, "B")
+                Answer(Type(pdb), Type("Animals"), Click("OK"))
+                main.ExportSelecedStacksToMemorizerToolStripMenuItem.PerformClick()
+            End Sub)
+        Dim bytes() As Byte = IO.File.ReadAllBytes(pdb)
+        Assert.Equal(2, bytes(76) * 256 + bytes(77))
+        Assert.Contains("cat" & Chr(0) & "gato", Text.Encoding.ASCII.GetString(bytes))
+    End Sub
 End Class
