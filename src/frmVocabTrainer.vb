@@ -216,6 +216,14 @@ Partial Public Class frmVocabTrainer
     End Sub
 
     ''' <summary>
+    ''' True when a stack is selected in the list; otherwise the user is asked to select one.
+    ''' </summary>
+    Private Function StackSelected() As Boolean
+        If dgvStacks.SelectedRows.Count = 0 Then MsgBox(GeneralStrings.GetString("SelectStackFirstLONG"), MsgBoxStyle.Information, GeneralStrings.GetString("SelectStackFirst"))
+        Return dgvStacks.SelectedRows.Count <> 0
+    End Function
+
+    ''' <summary>
     ''' The IDs of the stacks selected in the list.
     ''' </summary>
     Private Function SelectedStackIDs() As ArrayList
@@ -293,20 +301,14 @@ Partial Public Class frmVocabTrainer
     End Sub
 
     Private Sub EditSelectedStackToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditSelectedStackToolStripMenuItem.Click
-        If dgvStacks.SelectedRows.Count = 0 Then
-            MsgBox(GeneralStrings.GetString("SelectStackFirstLONG"), MsgBoxStyle.Information, GeneralStrings.GetString("SelectStackFirst"))
-            Exit Sub
-        End If
+        If Not StackSelected() Then Exit Sub
         Dim frm As New frmEditStack(CLng(dgvStacks.SelectedRows(0).Cells("ID").Value))
         frm.ShowDialog(Me)
         frm.Dispose()
     End Sub
 
     Private Sub DeleteSelectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSelectToolStripMenuItem.Click
-        If dgvStacks.SelectedRows.Count = 0 Then
-            MsgBox(GeneralStrings.GetString("SelectStackFirstLONG"), MsgBoxStyle.Information, GeneralStrings.GetString("SelectStackFirst"))
-            Exit Sub
-        End If
+        If Not StackSelected() Then Exit Sub
         If MsgBox(GeneralStrings.GetString("ConfirmDeleteStacks"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, GeneralStrings.GetString("DeleteStacks")) <> MsgBoxResult.Yes Then Exit Sub
 
         For Each SID As Long In SelectedStackIDs()
@@ -396,10 +398,7 @@ Partial Public Class frmVocabTrainer
     ''' Writes the words of the selected stacks as a Memorizer database, the way Export Verbs does.
     ''' </summary>
     Private Sub ExportSelecedStacksToMemorizerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportSelecedStacksToMemorizerToolStripMenuItem.Click
-        If dgvStacks.SelectedRows.Count = 0 Then
-            MsgBox(GeneralStrings.GetString("SelectStackFirstLONG"), MsgBoxStyle.Information, GeneralStrings.GetString("SelectStackFirst"))
-            Exit Sub
-        End If
+        If Not StackSelected() Then Exit Sub
         frmVerbExportMRZC.ExportToMemorizer(DumpSelectedStacksToWordArrayList(False, True, True), cmbLang.Text, cmbLang.Text, Me)
     End Sub
 
