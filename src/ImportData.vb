@@ -75,12 +75,12 @@ Public Class ImportData
 
         'if the file cannot be loaded, then catch the error and display nice message
 
+        'open the file to import
+        Dim importFile As TextReader = Nothing
+
         Try
             'clear the stacks we have in our array for importing
             Stacks.Clear()
-
-            'open the file to import
-            Dim importFile As TextReader
 
             Try
                 ' True lets the reader detect the encoding from a byte order mark.
@@ -175,8 +175,8 @@ Public Class ImportData
                 'data to parse
                 Dim data() As String = line.Split(CChar(delim))
 
-                'if there is no data, then skip this line
-                If data.Length = 0 Then
+                'if the row is too short to hold both words, then skip this line
+                If data.Length <= Math.Max(eng_col, for_col) Then
                     GoTo nextIteration
                 End If
 
@@ -224,25 +224,24 @@ Public Class ImportData
 
                 'handle Learned/Mastered flags
                 Try
-                    ' Learned and mastered share one Try. If the learned cell is not numeric,
-                    ' or the row is too short to reach it, the mastered cell is never read for
-                    ' that row.
+                    ' Learned and mastered share one Try. If the row is too short to reach the
+                    ' learned cell, the mastered cell is never read for that row.
                     If learned_col <> -1 Then
-                        ' VB's And does not short-circuit, so CDbl runs on every value. Text
-                        ' such as "no", "false" or "yes" makes CDbl throw, the Catch below
-                        ' swallows it, and the flag stays False. Only a numeric value other
-                        ' than zero sets it.
-                        If (CDbl(data(learned_col).Trim) <> 0 And _
-                                data(learned_col).Trim <> "no" And _
-                                data(learned_col).Trim <> "false") Then
+                        ' A cell sets the flag unless it is empty, zero, "no" or "false" (in any
+                        ' case). Only a numeric cell is converted, so text such as "yes" sets it.
+                        If ((Not IsNumeric(data(learned_col).Trim) OrElse CDbl(data(learned_col).Trim) <> 0) And _
+                                data(learned_col).Trim <> "" And _
+                                data(learned_col).Trim.ToLower <> "no" And _
+                                data(learned_col).Trim.ToLower <> "false") Then
                             w.import_Learned = True
                         End If
                     End If
 
                     If mastered_col <> -1 Then
-                        If (CDbl(data(mastered_col).Trim) <> 0 And _
-                                data(mastered_col).Trim <> "no" And _
-                                data(mastered_col).Trim <> "false") Then
+                        If ((Not IsNumeric(data(mastered_col).Trim) OrElse CDbl(data(mastered_col).Trim) <> 0) And _
+                                data(mastered_col).Trim <> "" And _
+                                data(mastered_col).Trim.ToLower <> "no" And _
+                                data(mastered_col).Trim.ToLower <> "false") Then
                             w.import_Mastered = True
                         End If
                     End If
@@ -264,6 +263,7 @@ nextIteration:
 
             Return True
         Catch ex As Exception
+            If Not importFile Is Nothing Then importFile.Close()
             MsgBox("A problem was encountered while importing the data." & _
                     vbNewLine & vbNewLine & _
                     "If you would like, you may e-mail the file to help@support.example for assistance.", MsgBoxStyle.Exclamation, "Problem Encountered")

@@ -46,6 +46,7 @@ Public Class frmEditStack
     While reader.Read
       cmbLang.Items.Add(reader("StackLanguage").ToString)
     End While
+    reader.Close()
 
     ' If reading Settings fails, L1Name keeps its default of "English".
     Try
@@ -61,6 +62,7 @@ Public Class frmEditStack
           L1Name = "English"
         End Try
       End If
+      dr.Close()
     Catch
     End Try
 
@@ -122,14 +124,14 @@ Public Class frmEditStack
       da.InsertCommand = cb.GetInsertCommand
       da.Update(ds)
     End If
-    ds = Nothing
-    da = Nothing
 
     With dgv
       If .SelectedRows.Count = 0 Then
         MsgBox(frmVocabTrainer.GeneralStrings.GetString("SelectWordToDeleteFirst"), MsgBoxStyle.Information, frmVocabTrainer.GeneralStrings.GetString("SelectWordFirst"))
         Exit Sub
       End If
+      ds = Nothing
+      da = Nothing
 
       ' IDs are captured before any delete, because the grid is rebuilt from the database
       ' afterwards.
@@ -159,7 +161,7 @@ Public Class frmEditStack
       updatecmd.Parameters.AddWithValue("@SID", CurrentSID)
       updatecmd.ExecuteNonQuery()
     Catch ex As Exception
-
+      MsgBox(ex.Message, MsgBoxStyle.Exclamation, frmVocabTrainer.GeneralStrings.GetString("ErrorOccurred"))
     End Try
   End Sub
 

@@ -158,6 +158,8 @@ Public Class frmVerbExportMRZC
 
         Dim MySWriter As IO.TextWriter
         Try
+            ' An old file of the chosen name is removed first, so only a new one counts as success.
+            IO.File.Delete(dlgSave.FileName)
             ' The intermediate file sits beside the chosen .pdb with the same base name, so
             ' C:\x\verbs.pdb gives C:\x\verbs.mrc.
             MySWriter = New IO.StreamWriter(IO.Path.ChangeExtension(dlgSave.FileName, ".mrc"))

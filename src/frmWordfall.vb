@@ -40,70 +40,74 @@ Public Class frmWordfall
         Do
             If IsClosed Then Exit Sub
             Dim Changed As Boolean = False
-            Try
-                ' Running can shrink while this loop runs, so the bound is checked again on each
-                ' pass.
-                For i As Integer = 0 To Running.Count - 1
-                    If i > Running.Count - 1 Then Exit For
-                    ' Interval is seconds per one-pixel step, so 0.077 moves a word about 13
-                    ' pixels a second; larger values fall slower.
-                    If Now.Subtract(CType(Running(i), RunningWord).UpdatedTime).TotalSeconds > Interval Then
-                        Changed = True
-                        Dim p As New Point(CType(Running(i), RunningWord).Location.Location.X, CType(Running(i), RunningWord).Location.Location.Y + 1)
-                        Dim r As Rectangle = CType(Running(i), RunningWord).Location
-                        r.Location = p
-                        CType(Running(i), RunningWord).Location = r
-                        CType(Running(i), RunningWord).UpdatedTime = Now
-                        If CType(Running(i), RunningWord).Location.Location.Y > FallPanel.Height Then
-                            Running.RemoveAt(i)
-                            Score -= 50
-                            ' Once the score is below -200, each word that reaches the bottom
-                            ' slows the fall by 0.002 seconds per step.
-                            If Score < -200 Then
-                                Interval += 0.002
+            SyncLock Running
+                Try
+                    ' Running can shrink while this loop runs, so the bound is checked again on each
+                    ' pass.
+                    For i As Integer = 0 To Running.Count - 1
+                        If i > Running.Count - 1 Then Exit For
+                        ' Interval is seconds per one-pixel step, so 0.077 moves a word about 13
+                        ' pixels a second; larger values fall slower.
+                        If Now.Subtract(CType(Running(i), RunningWord).UpdatedTime).TotalSeconds > Interval Then
+                            Changed = True
+                            Dim p As New Point(CType(Running(i), RunningWord).Location.Location.X, CType(Running(i), RunningWord).Location.Location.Y + 1)
+                            Dim r As Rectangle = CType(Running(i), RunningWord).Location
+                            r.Location = p
+                            CType(Running(i), RunningWord).Location = r
+                            CType(Running(i), RunningWord).UpdatedTime = Now
+                            If CType(Running(i), RunningWord).Location.Location.Y > FallPanel.Height Then
+                                Running.RemoveAt(i)
+                                Score -= 50
+                                ' Once the score is below -200, each word that reaches the bottom
+                                ' slows the fall by 0.002 seconds per step.
+                                If Score < -200 Then
+                                    Interval += 0.002
+                                End If
                             End If
                         End If
-                    End If
-                Next
-            Catch
-                ' ignore errors here.
-            End Try
-            Dim Attempts As Integer = 0
-            Dim MaxAttempts As Integer = 1000
-            ' At most one new word is added per pass.
-            If Running.Count < MaxAtOnce Then
-                Try
-                    ' Stop after 1000 draws so that a stack with fewer distinct pairs than
-                    ' MaxAtOnce still goes back to moving the words.
-                    Do While Attempts < MaxAttempts
-                        Attempts += 1
-                        ' With an empty Words list, Words(0) throws and the Catch below leaves the
-                        ' word count unchanged.
-                        Dim i As Integer = Rand.Next(0, Words.Count)
-                        Dim L1 As String = CType(Words(i), clsVocabWord).English
-                        Dim L2 As String = CType(Words(i), clsVocabWord).Foreign
-
-                        ' Skip a pair that is already falling, so one typed answer never matches
-                        ' two words.
-                        For j As Integer = 0 To Running.Count - 1
-                            If L1 = CType(Running(j), RunningWord).L1 And L2 = CType(Running(j), RunningWord).L2 Then
-                                Continue Do
-                            End If
-                        Next
-
-                        Dim rw As New RunningWord
-                        rw.L1 = L1
-                        rw.L2 = L2
-                        rw.UpdatedTime = Now()
-                        rw.Location = FindNonCollisionRect(L1, L2)
-                        Running.Add(rw)
-                        Changed = True
-                        Exit Do
-                    Loop
+                    Next
                 Catch
                     ' ignore errors here.
                 End Try
-            End If
+                Dim Attempts As Integer = 0
+                Dim MaxAttempts As Integer = 1000
+                ' At most one new word is added per pass.
+                If Running.Count < MaxAtOnce Then
+                    Try
+                        ' Stop after 1000 draws so that a stack with fewer distinct pairs than
+                        ' MaxAtOnce still goes back to moving the words.
+                        Do While Attempts < MaxAttempts
+                            Attempts += 1
+                            ' With an empty Words list, Words(0) throws and the Catch below leaves the
+                            ' word count unchanged.
+                            Dim i As Integer = Rand.Next(0, Words.Count)
+                            Dim L1 As String = CType(Words(i), clsVocabWord).English
+                            Dim L2 As String = CType(Words(i), clsVocabWord).Foreign
+
+                            ' Skip a pair that is already falling, so one typed answer never matches
+                            ' two words.
+                            For j As Integer = 0 To Running.Count - 1
+                                If L1 = CType(Running(j), RunningWord).L1 And L2 = CType(Running(j), RunningWord).L2 Then
+                                    Continue Do
+                                End If
+                            Next
+
+                            Dim rw As New RunningWord
+                            rw.L1 = L1
+                            rw.L2 = L2
+                            rw.UpdatedTime = Now()
+                            rw.Location = FindNonCollisionRect(L1, L2)
+                            Running.Add(rw)
+                            Changed = True
+                            Exit Do
+                        Loop
+                    Catch
+                        ' ignore errors here.
+                    End Try
+                End If
+            End SyncLock
+            ' A pause outside the lock lets the window's painting and typed answers take it.
+            Threading.Thread.Sleep(1)
             If Changed Then
                 clsSafeInvokeHandler.Invoke(FallPanel, "Refresh", New Object() {})
             End If
@@ -116,8 +120,10 @@ Public Class frmWordfall
     ''' last candidate even if all 1000 overlap.
     ''' </summary>
     Function FindNonCollisionRect(ByVal L1 As String, ByVal L2 As String) As Rectangle
-        Dim SL1 As SizeF = FallPanel.CreateGraphics.MeasureString(L1, TextFont, FallPanel.Width)
-        Dim SL2 As SizeF = FallPanel.CreateGraphics.MeasureString(L2, TextFont, FallPanel.Width)
+        Dim g As Graphics = FallPanel.CreateGraphics
+        Dim SL1 As SizeF = g.MeasureString(L1, TextFont, FallPanel.Width)
+        Dim SL2 As SizeF = g.MeasureString(L2, TextFont, FallPanel.Width)
+        g.Dispose()
         Dim S As SizeF = CType(IIf(SL1.Width > SL2.Width, SL1, SL2), SizeF)
         ' The height is doubled because the lower part of the panel draws both L1 and L2.
         S.Height *= 2
@@ -147,19 +153,21 @@ Public Class frmWordfall
         Dim g As Graphics = e.Graphics
         g.SmoothingMode = Drawing2D.SmoothingMode.HighSpeed
         g.Clear(Color.LightBlue)
-        Try
-            ' Below two thirds of the height, the translation is shown in red under the word.
-            Dim DeadZone As Integer = CInt(FallPanel.Height / 3 * 2)
-            For i As Integer = 0 To Running.Count - 1
-                If i > Running.Count - 1 Then Exit For
-                If CType(Running(i), RunningWord).Location.Top < DeadZone Then
-                    g.DrawString(CType(Running(i), RunningWord).L1, TextFont, Brushes.Black, CType(Running(i), RunningWord).Location.X, CType(Running(i), RunningWord).Location.Y)
-                Else
-                    g.DrawString(CType(Running(i), RunningWord).L1 & vbCrLf & CType(Running(i), RunningWord).L2, TextFont, Brushes.Red, CType(Running(i), RunningWord).Location.X, CType(Running(i), RunningWord).Location.Y)
-                End If
-            Next
-        Catch
-        End Try
+        SyncLock Running
+            Try
+                ' Below two thirds of the height, the translation is shown in red under the word.
+                Dim DeadZone As Integer = CInt(FallPanel.Height / 3 * 2)
+                For i As Integer = 0 To Running.Count - 1
+                    If i > Running.Count - 1 Then Exit For
+                    If CType(Running(i), RunningWord).Location.Top < DeadZone Then
+                        g.DrawString(CType(Running(i), RunningWord).L1, TextFont, Brushes.Black, CType(Running(i), RunningWord).Location.X, CType(Running(i), RunningWord).Location.Y)
+                    Else
+                        g.DrawString(CType(Running(i), RunningWord).L1 & vbCrLf & CType(Running(i), RunningWord).L2, TextFont, Brushes.Red, CType(Running(i), RunningWord).Location.X, CType(Running(i), RunningWord).Location.Y)
+                    End If
+                Next
+            Catch
+            End Try
+        End SyncLock
         g.DrawLine(Pens.Red, 0, FallPanel.Height, FallPanel.Width, FallPanel.Height)
         If Not txtScore.Text = Score.ToString Then
             txtScore.Text = Score.ToString
@@ -183,26 +191,28 @@ Public Class frmWordfall
         ' Case, outer spaces and diacritics are ignored when matching.
         Dim Q As String = frmVocabTrainer.RemoveDiacritics(TextBox1.Text.ToLower.Trim)
         Dim DeadZone As Integer = CInt(FallPanel.Height / 2)
-        Try
-            For i As Integer = 0 To Running.Count - 1
-                If i > Running.Count - 1 Then Exit For
-                If Q = frmVocabTrainer.RemoveDiacritics(CType(Running(i), RunningWord).L2.Trim.ToLower) Then
-                    ' An answer in the top half earns 40 points, and one lower down earns 20.
-                    If CType(Running(i), RunningWord).Location.Top < DeadZone Then
-                        Score += 40
-                    Else
-                        Score += 20
+        SyncLock Running
+            Try
+                For i As Integer = 0 To Running.Count - 1
+                    If i > Running.Count - 1 Then Exit For
+                    If Q = frmVocabTrainer.RemoveDiacritics(CType(Running(i), RunningWord).L2.Trim.ToLower) Then
+                        ' An answer in the top half earns 40 points, and one lower down earns 20.
+                        If CType(Running(i), RunningWord).Location.Top < DeadZone Then
+                            Score += 40
+                        Else
+                            Score += 20
+                        End If
+                        ' Clearing the text raises this handler again with an empty query.
+                        TextBox1.Text = ""
+                        If Score > 200 Then
+                            Interval -= 0.002
+                        End If
+                        Running.RemoveAt(i)
                     End If
-                    ' Clearing the text raises this handler again with an empty query.
-                    TextBox1.Text = ""
-                    If Score > 200 Then
-                        Interval -= 0.002
-                    End If
-                    Running.RemoveAt(i)
-                End If
-            Next
-        Catch
-        End Try
+                Next
+            Catch
+            End Try
+        End SyncLock
     End Sub
 
     Private Sub frmWordfall_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -21,6 +21,9 @@ Public Class StackEditorTests
                            editor.txtForeign.Text = "pájaro"
                            editor.btnAdd.PerformClick()
                            Assert.Equal(3, editor.dgv.Rows.Count)
+                           editor.dgv.ClearSelection()
+                           Answer(Click("OK"))
+                           editor.btnDelete.PerformClick()
                            editor.dgv.Rows(1).Cells("Target").Value = "gato"
                            editor.dgv.ClearSelection()
                            editor.dgv.Rows(2).Selected = True
