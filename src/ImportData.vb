@@ -378,7 +378,7 @@ nextIteration:
 
                         ' OleDb binds parameters by position, not by name. The AddWithValue
                         ' calls must stay in the same order as the VALUES list.
-                        wordInsertCMD.Parameters.AddWithValue("@SID", CType(long.Parse(stackID.ToString), Long))
+                        wordInsertCMD.Parameters.AddWithValue("@SID", stackID)
                         wordInsertCMD.Parameters.AddWithValue("@ENGL", Stacks.Item(StackNum).words.item(CurrentWordInStack).English)
                         wordInsertCMD.Parameters.AddWithValue("@FORE", Stacks.Item(StackNum).words.item(CurrentWordInStack).Foreign)
 
@@ -403,7 +403,7 @@ nextIteration:
                         Dim query2 As String = "INSERT INTO Words (StackID, English, Target, Learned, Mastered, ShownBefore) VALUES (@SID, @ENGL, @FORE, @LRND, @MSTRD, @SHWN)"
                         Dim wordInsertCMD As New OleDb.OleDbCommand(query2, VocabDB)
 
-                        wordInsertCMD.Parameters.AddWithValue("@SID", CType(long.Parse(stackID.ToString), Long))
+                        wordInsertCMD.Parameters.AddWithValue("@SID", stackID)
                         wordInsertCMD.Parameters.AddWithValue("@ENGL", Stacks.Item(StackNum).words.item(CurrentWordInStack).English)
                         wordInsertCMD.Parameters.AddWithValue("@FORE", Stacks.Item(StackNum).words.item(CurrentWordInStack).Foreign)
 
@@ -430,7 +430,7 @@ nextIteration:
                     Dim query2 As String = "INSERT INTO Words (StackID, English, Target, Learned, Mastered, ShownBefore) VALUES (@SID, @ENGL, @FORE, @LRND, @MSTRD, @SHWN)"
                     Dim wordInsertCMD As New OleDb.OleDbCommand(query2, VocabDB)
 
-                    wordInsertCMD.Parameters.AddWithValue("@SID", CType(long.Parse(stackID.ToString), Long))
+                    wordInsertCMD.Parameters.AddWithValue("@SID", stackID)
                     wordInsertCMD.Parameters.AddWithValue("@ENGL", Stacks.Item(StackNum).words.item(CurrentWordInStack).English)
                     wordInsertCMD.Parameters.AddWithValue("@FORE", Stacks.Item(StackNum).words.item(CurrentWordInStack).Foreign)
 

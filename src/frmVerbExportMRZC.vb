@@ -207,7 +207,7 @@ Public Class frmVerbExportMRZC
             ' output .pdb first and .mrc input second. WaitForExit keeps the UI blocked until
             ' the converter finishes, which is required because the .mrc is deleted right
             ' after.
-            Process.Start(mrzcLocation, "-c " & CType(Owner, frmVocabTrainer).GetShortPathName(dlgSave.FileName) & " " & CType(Owner, frmVocabTrainer).GetShortPathName(IO.Path.ChangeExtension(dlgSave.FileName, ".mrc"))).WaitForExit()
+            Process.Start(mrzcLocation, "-c " & Owner.GetShortPathName(dlgSave.FileName) & " " & Owner.GetShortPathName(IO.Path.ChangeExtension(dlgSave.FileName, ".mrc"))).WaitForExit()
             Try
                 ' A failed delete is ignored, which leaves the .mrc beside the .pdb.
                 IO.File.Delete(IO.Path.ChangeExtension(dlgSave.FileName, ".mrc"))

@@ -24,7 +24,7 @@ Public Class frmWordfall
             WordThread.Abort()
         End If
         IsClosed = True
-        CType(Me.Owner, frmVocabTrainer).Show()
+        Me.Owner.Show()
     End Sub
 
     Public Sub RunWords()
