@@ -373,8 +373,7 @@ nextIteration:
                         'now insert this word. the RIGHT way.
                         'INSERT THE WORD
 
-                        Dim query2 As String = "INSERT INTO Words (StackID, English, Target, Learned, Mastered, ShownBefore) VALUES (@SID, @ENGL, @FORE, @LRND, @MSTRD, @SHWN)"
-                        Dim wordInsertCMD As New OleDb.OleDbCommand(query2, VocabDB)
+                        Dim wordInsertCMD As New OleDb.OleDbCommand("INSERT INTO Words (StackID, English, Target, Learned, Mastered, ShownBefore) VALUES (@SID, @ENGL, @FORE, @LRND, @MSTRD, @SHWN)", VocabDB)
 
                         ' OleDb binds parameters by position, not by name. The AddWithValue
                         ' calls must stay in the same order as the VALUES list.
@@ -400,8 +399,7 @@ nextIteration:
                         '   current stack (up to 25 words), so insert as normal
 
                         ' insert the word at that stack
-                        Dim query2 As String = "INSERT INTO Words (StackID, English, Target, Learned, Mastered, ShownBefore) VALUES (@SID, @ENGL, @FORE, @LRND, @MSTRD, @SHWN)"
-                        Dim wordInsertCMD As New OleDb.OleDbCommand(query2, VocabDB)
+                        Dim wordInsertCMD As New OleDb.OleDbCommand("INSERT INTO Words (StackID, English, Target, Learned, Mastered, ShownBefore) VALUES (@SID, @ENGL, @FORE, @LRND, @MSTRD, @SHWN)", VocabDB)
 
                         wordInsertCMD.Parameters.AddWithValue("@SID", stackID)
                         wordInsertCMD.Parameters.AddWithValue("@ENGL", Stacks.Item(StackNum).words.item(CurrentWordInStack).English)
@@ -427,8 +425,7 @@ nextIteration:
                 Dim CurrentWordInStack As Integer
                 For CurrentWordInStack = 0 To Stacks.Item(StackNum).words.count - 1
                     'insert the word at that stack
-                    Dim query2 As String = "INSERT INTO Words (StackID, English, Target, Learned, Mastered, ShownBefore) VALUES (@SID, @ENGL, @FORE, @LRND, @MSTRD, @SHWN)"
-                    Dim wordInsertCMD As New OleDb.OleDbCommand(query2, VocabDB)
+                    Dim wordInsertCMD As New OleDb.OleDbCommand("INSERT INTO Words (StackID, English, Target, Learned, Mastered, ShownBefore) VALUES (@SID, @ENGL, @FORE, @LRND, @MSTRD, @SHWN)", VocabDB)
 
                     wordInsertCMD.Parameters.AddWithValue("@SID", stackID)
                     wordInsertCMD.Parameters.AddWithValue("@ENGL", Stacks.Item(StackNum).words.item(CurrentWordInStack).English)

@@ -93,8 +93,7 @@ Public Class frmEditStack
 
   Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
     If Not txtForeign.Text = "" And Not txtEnglish.Text = "" Then
-      Dim sqlstring As String = "INSERT INTO Words (StackID, English, Target) VALUES (@SID, @ENGL, @FORE)"
-      Dim cmd As New OleDbCommand(sqlstring, CType(Owner, frmVocabTrainer).VocabDatabase)
+      Dim cmd As New OleDbCommand("INSERT INTO Words (StackID, English, Target) VALUES (@SID, @ENGL, @FORE)", CType(Owner, frmVocabTrainer).VocabDatabase)
 
       cmd.Parameters.AddWithValue("@SID", CurrentSID)
       cmd.Parameters.AddWithValue("@ENGL", txtEnglish.Text)
